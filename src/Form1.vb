@@ -1,11 +1,15 @@
 Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Double.Parse throws on empty or non-numeric text, such as after a reset.
-        Dim depth As Double = Double.Parse(Me.depth.Text)
-        Dim period As Double = Double.Parse(Me.period.Text)
-        Dim wheight As Double = Double.Parse(Me.wheight.Text)
-        Dim slope As Double = Double.Parse(Me.slope.Text)
-        Dim mateial As Double = Double.Parse(Me.material.Text)
+        ' Empty or non-numeric text, such as after a reset, gives no result.
+        Dim depth, period, wheight, slope, mateial As Double
+        If Not (Double.TryParse(Me.depth.Text, depth) AndAlso
+                Double.TryParse(Me.period.Text, period) AndAlso
+                Double.TryParse(Me.wheight.Text, wheight) AndAlso
+                Double.TryParse(Me.slope.Text, slope) AndAlso
+                Double.TryParse(Me.material.Text, mateial)) Then
+            reflection.Text = ""
+            Return
+        End If
         ' The slope field is entered in degrees and converted to radians here.
         slope = Math.PI * slope / 180.0
         Dim ww As New Wave

@@ -9,6 +9,7 @@ Public Class Form1Tests
     <Theory>
     <InlineData("2", "10", "1.0", "0.14")>
     <InlineData("2", "30", "0.31", "0.31")>
+    <InlineData("", "10", "1.0", "")>
     Public Sub ConfirmShowsReflectionCoefficient(height As String, slope As String, material As String, expected As String)
         Using form = ShownForm()
             form.depth.Text = "20"
@@ -16,6 +17,7 @@ Public Class Form1Tests
             form.wheight.Text = height
             form.slope.Text = slope
             form.material.Text = material
+            form.reflection.Text = "0.99"
             form.Button1.PerformClick()
             Assert.Equal(expected, form.reflection.Text)
         End Using
