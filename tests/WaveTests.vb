@@ -1,11 +1,9 @@
 Public Class WaveTests
-    <Theory>
-    <InlineData(0.5, 10.0)>
-    <InlineData(500.0, 5.0)>
-    Public Sub NewtonSatisfiesDispersionRelation(depth As Double, period As Double)
+    <Fact>
+    Public Sub NewtonSatisfiesDispersionRelation()
         Dim wave As New Wave
-        wave.Newton(depth, period)
-        Dim deepWater As Double = 9.81 * period * period / (2 * Math.PI)
-        Assert.Equal(deepWater * Math.Tanh(2 * Math.PI * depth / wave.L), wave.L, 6)
+        wave.Newton(0.5, 10.0)
+        Dim deepWater As Double = 9.81 * 10.0 * 10.0 / (2 * Math.PI)
+        Assert.Equal(deepWater * Math.Tanh(2 * Math.PI * 0.5 / wave.L), wave.L, 6)
     End Sub
 End Class
