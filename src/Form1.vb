@@ -1,24 +1,22 @@
 Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Empty or non-numeric text, such as after a reset, gives no result.
-        Dim depth, period, wheight, slope, mateial As Double
+        Dim depth, period, wheight, slope, material As Double
         If Not (Double.TryParse(Me.depth.Text, depth) AndAlso
                 Double.TryParse(Me.period.Text, period) AndAlso
                 Double.TryParse(Me.wheight.Text, wheight) AndAlso
                 Double.TryParse(Me.slope.Text, slope) AndAlso
-                Double.TryParse(Me.material.Text, mateial)) Then
+                Double.TryParse(Me.material.Text, material)) Then
             reflection.Text = ""
             Return
         End If
         ' The slope field is entered in degrees and converted to radians here.
         slope = Math.PI * slope / 180.0
-        Dim ww As New Wave
+        Dim wave As New Wave
         ' L is read only after Newton runs, and that wavelength is passed to Reflection.
-        ww.Newton(depth, period)
-        Dim wlenth As Double = ww.L
-        ww.Reflection(wheight, wlenth, slope, mateial)
-        Dim Krr As Double = ww.Kr
-        reflection.Text = Krr.ToString("f2")
+        wave.Newton(depth, period)
+        wave.Reflection(wheight, wave.L, slope, material)
+        reflection.Text = wave.Kr.ToString("f2")
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
